@@ -6,17 +6,7 @@ Imports ModellbahnCodierschalter
 ''' image pixel by pixel with the LED resources.
 ''' </summary>
 Public Class AdresseTests
-    Implements IDisposable
-
-    Private ReadOnly mdi As New frmMDI
-
-    Public Sub New()
-        mdi.Show()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        mdi.Close()
-    End Sub
+    Inherits MitHauptfenster
 
     Private Function Oeffne(Of T As Form)(menue As ToolStripMenuItem) As T
         menue.PerformClick()

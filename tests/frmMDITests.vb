@@ -3,13 +3,13 @@ Imports ModellbahnCodierschalter
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' The main window's menu, each test on its own shown frmMDI; closing it afterwards also closes
-''' its children, so the register of open windows starts empty for the next test.
+''' Each test on its own shown frmMDI; closing it afterwards also closes its children, so the
+''' register of open windows starts empty for the next test.
 ''' </summary>
-Public Class frmMDITests
+Public MustInherit Class MitHauptfenster
     Implements IDisposable
 
-    Private ReadOnly mdi As New frmMDI
+    Protected ReadOnly mdi As New frmMDI
 
     Public Sub New()
         mdi.Show()
@@ -18,6 +18,13 @@ Public Class frmMDITests
     Public Sub Dispose() Implements IDisposable.Dispose
         mdi.Close()
     End Sub
+End Class
+
+''' <summary>
+''' The main window's menu.
+''' </summary>
+Public Class frmMDITests
+    Inherits MitHauptfenster
 
     <Fact>
     Public Sub Programm_startet_und_bleibt_offen()
