@@ -8,11 +8,6 @@ Imports ModellbahnCodierschalter
 Public Class AdresseTests
     Inherits MitHauptfenster
 
-    Private Function Oeffne(Of T As Form)(menue As ToolStripMenuItem) As T
-        menue.PerformClick()
-        Return mdi.MdiChildren.OfType(Of T).Single()
-    End Function
-
     ' schalter(n) is switch n; only the numbers given are on afterwards.
     Private Sub Stelle(schalter As CheckBox(), ParamArray an As Integer())
         For n = 1 To schalter.Length - 1

@@ -18,6 +18,11 @@ Public MustInherit Class MitHauptfenster
     Public Sub Dispose() Implements IDisposable.Dispose
         mdi.Close()
     End Sub
+
+    Protected Function Oeffne(Of T As Form)(menue As ToolStripMenuItem) As T
+        menue.PerformClick()
+        Return mdi.MdiChildren.OfType(Of T).Single()
+    End Function
 End Class
 
 ''' <summary>
@@ -47,10 +52,8 @@ Public Class frmMDITests
 
     <Fact>
     Public Sub Ansicht_ordnet_die_Fenster_an()
-        mdi.FormularAnzeigenToolStripMenuItem.PerformClick()
-        mdi.Formular3NurEinmalAnzeigenToolStripMenuItem.PerformClick()
-        Dim lok = mdi.MdiChildren.OfType(Of frmAdresseLok).Single()
-        Dim weiche = mdi.MdiChildren.OfType(Of frmAdresseWeiche).Single()
+        Dim lok = Oeffne(Of frmAdresseLok)(mdi.FormularAnzeigenToolStripMenuItem)
+        Dim weiche = Oeffne(Of frmAdresseWeiche)(mdi.Formular3NurEinmalAnzeigenToolStripMenuItem)
 
         mdi.FensterHorizontalAngeordnetToolStripMenuItem.PerformClick()
         Assert.Equal(lok.Left, weiche.Left)
