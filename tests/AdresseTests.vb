@@ -39,18 +39,19 @@ Public Class AdresseTests
     Public Sub Lok_Schalter_ergeben_Adresse()
         Dim lok = Oeffne(Of frmAdresseLok)(mdi.FormularAnzeigenToolStripMenuItem)
         Dim schalter = {Nothing, lok.ckb1, lok.ckb2, lok.ckb3, lok.ckb4, lok.ckb5, lok.ckb6, lok.ckb7, lok.ckb8}
+        Dim leds = {lok.pbxLED2, lok.pbxLED1}
 
         Stelle(schalter, 2)
-        Assert.Equal("79", Anzeige(lok.pbxLED2, lok.pbxLED1))
+        Assert.Equal("79", Anzeige(leds))
         Stelle(schalter)
-        Assert.Equal("00", Anzeige(lok.pbxLED2, lok.pbxLED1))
+        Assert.Equal("00", Anzeige(leds))
         Stelle(schalter, 7, 5, 4)
-        Assert.Equal("05", Anzeige(lok.pbxLED2, lok.pbxLED1))
+        Assert.Equal("05", Anzeige(leds))
         Stelle(schalter, 1, 3, 5, 7)
-        Assert.Equal("80", Anzeige(lok.pbxLED2, lok.pbxLED1))
+        Assert.Equal("80", Anzeige(leds))
         Stelle(schalter, 1, 2)
         Assert.StartsWith("Fehler", lok.lblLokadresse.Text)
-        Assert.Equal("00", Anzeige(lok.pbxLED2, lok.pbxLED1))
+        Assert.Equal("00", Anzeige(leds))
     End Sub
 
     <Fact>
