@@ -78,13 +78,12 @@ Public Class frmMDITests
 
     ' Shows the window once however often it is clicked, and again after it was closed.
     Private Function NurEinmal(Of T As Form)(menue As ToolStripMenuItem) As T
-        menue.PerformClick()
+        Dim fenster = Oeffne(Of T)(menue)
         menue.PerformClick()
         Assert.Single(mdi.MdiChildren)
-        mdi.MdiChildren.OfType(Of T).Single().Close()
+        fenster.Close()
         Assert.Empty(mdi.MdiChildren)
-        menue.PerformClick()
-        Return mdi.MdiChildren.OfType(Of T).Single()
+        Return Oeffne(Of T)(menue)
     End Function
 
     <Fact>
