@@ -24,11 +24,11 @@ Public Class frmAdresseLok
 
     Private Sub btnLokadressenInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLokadressenInfo.Click
 
-        Dim text As String = "Digitale-Lokadressen"
-        Dim title As String = "Es können maximal 80 Lokadressen" & vbLf & _
-                              "von 1 bis 80 codiert werden."
+        Dim msgTitle As String = "Digitale-Lokadressen"
+        Dim Message As String = "Es können maximal 80 Lokadressen" & vbLf & _
+                                "von 1 bis 80 codiert werden."
 
-        MsgBox(title, MsgBoxStyle.Information, text)
+        MsgBox(Message, MsgBoxStyle.Information, msgTitle)
 
     End Sub
 
