@@ -25,7 +25,6 @@ Public Class frmMDI
 
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
         'alle Fenster schließen
-        Dim AnzahlOffeneFormulare = Me.MdiChildren.Length
         ' MdiChildren hands back an array built before the loop, so closing children inside it
         ' does not upset the iteration.
         For Each frmX As Form In Me.MdiChildren
