@@ -101,28 +101,28 @@ Public Class frmAdresseLok
     ''' "7" on pbxLED1 and "4" on pbxLED2. Values above 99 leave the display unchanged.
     ''' </summary>
     Public Sub SetNumber(ByVal num As Integer)
-        Dim a As String = "0"
-        Dim b As String = "0"
+        Dim zahl1 As String = "0"
+        Dim zahl2 As String = "0"
 
         If num > 99 Then
             Exit Sub
         End If
 
         If num = 0 Then
-            a = "0"
-            b = "0"
+            zahl1 = "0"
+            zahl2 = "0"
         End If
 
         If num > 0 And Len(CStr(num)) = 1 Then
-            a = CStr(num).Substring(0, 1)
+            zahl1 = CStr(num).Substring(0, 1)
         End If
 
         If Len(CStr(num)) = 2 Then
-            a = CStr(num).Substring(1, 1)
-            b = CStr(num).Substring(0, 1)
+            zahl1 = CStr(num).Substring(1, 1)
+            zahl2 = CStr(num).Substring(0, 1)
         End If
 
-        Select Case a
+        Select Case zahl1
             Case "0"
                 pbxLED1.Image = My.Resources.LED0
             Case "1"
@@ -145,7 +145,7 @@ Public Class frmAdresseLok
                 pbxLED1.Image = My.Resources.LED9
         End Select
 
-        Select Case b
+        Select Case zahl2
             Case "0"
                 pbxLED2.Image = My.Resources.LED0
             Case "1"
