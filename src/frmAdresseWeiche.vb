@@ -34,7 +34,7 @@ Public Class frmAdresseWeiche
     Private Sub CheckBoxEvent(ByVal sender As Object, ByVal e As EventArgs)
         ' Every event recomputes from all ten boxes. The label is blanked and the display set to
         ' 000 first, so an invalid or out-of-range setting leaves 000.
-        Dim addressAdjustment As Integer = 0
+        Dim Nummer As Integer = 0
         lblMagAdresse.Text = ""
         Me.SetNumber(0)
 
@@ -51,51 +51,51 @@ Public Class frmAdresseWeiche
         Else
             ' calculate current magnet-adress
             If ckb1.Checked Then
-                addressAdjustment += 2
+                Nummer += 2
             End If
             If ckb2.Checked Then
-                addressAdjustment += 1
+                Nummer += 1
             End If
             If ckb3.Checked Then
-                addressAdjustment += 6
+                Nummer += 6
             End If
             If ckb4.Checked Then
-                addressAdjustment += 3
+                Nummer += 3
             End If
             If ckb5.Checked Then
-                addressAdjustment += 18
+                Nummer += 18
             End If
             If ckb6.Checked Then
-                addressAdjustment += 9
+                Nummer += 9
             End If
             If ckb7.Checked Then
-                addressAdjustment += 54
+                Nummer += 54
             End If
             If ckb8.Checked Then
-                addressAdjustment += 27
+                Nummer += 27
             End If
 
-            If (addressAdjustment < 80) Then
+            If (Nummer < 80) Then
                 ' Block = 80 − sum, and each block holds four addresses. Example: switches 5 and 7
                 ' give 72, so (80 − 72) × 4 = 32. Switch 9 then gives 31, switch 10 gives 30, and
                 ' both give 29.
-                addressAdjustment = (80 - addressAdjustment) * 4
+                Nummer = (80 - Nummer) * 4
                 If ckb9.Checked Then
-                    addressAdjustment -= 1
+                    Nummer -= 1
                 End If
                 If ckb10.Checked Then
-                    addressAdjustment -= 2
+                    Nummer -= 2
                 End If
             End If
 
             ' With switches 1–8 all off the formula would give 320, so the result is forced to 0
             ' and nothing is shown.
             If Not (ckb1.Checked) And Not (ckb2.Checked) And Not (ckb3.Checked) And Not (ckb4.Checked) And Not (ckb5.Checked) And Not (ckb6.Checked) And Not (ckb7.Checked) And Not (ckb8.Checked) Then
-                addressAdjustment = 0
+                Nummer = 0
             End If
             ' Sums below 16 give addresses above 256 and are not displayed.
-            If addressAdjustment > 0 And addressAdjustment <= 256 Then
-                Me.SetNumber(addressAdjustment)
+            If Nummer > 0 And Nummer <= 256 Then
+                Me.SetNumber(Nummer)
             End If
         End If
     End Sub
@@ -203,7 +203,7 @@ Public Class frmAdresseWeiche
         Codierschalterstellung()
     End Sub
     Private Sub Codierschalterstellung()
-        Dim ua As Integer = 0
+        Dim Nummer As Integer = 0
         Dim anzahlPorts As Integer = 0
 
         ' Everything is cleared first because the steps below only ever set boxes.
@@ -218,64 +218,64 @@ Public Class frmAdresseWeiche
         ckb91.Checked = False
         ckb101.Checked = False
 
-        ua = nudMagnetadresse.Value
+        Nummer = nudMagnetadresse.Value
 
         ' The remainder picks switches 9/10 and rounds up to the next multiple of four. Example:
         ' 31 mod 4 = 3, which sets switch 9 and gives 32.
-        anzahlPorts = ua Mod 4
+        anzahlPorts = Nummer Mod 4
 
         Select Case anzahlPorts
             Case 1
-                ua += 3
+                Nummer += 3
                 ckb91.Checked = True
                 ckb101.Checked = True
             Case 2
-                ua += 2
+                Nummer += 2
                 ckb101.Checked = True
             Case 3
-                ua += 1
+                Nummer += 1
                 ckb91.Checked = True
         End Select
-        ua \= 4
+        Nummer \= 4
 
         ' Address 0 gives block 0 and leaves every box off. 32 \ 4 = 8 gives 80 − 8 = 72.
-        If ua < 80 And ua > 0 Then
-            ua = 80 - ua
+        If Nummer < 80 And Nummer > 0 Then
+            Nummer = 80 - Nummer
         End If
 
         ' Greedy from the largest value down. Within each pair the odd switch (2×weight) is tested
         ' before the even one, which keeps every digit below 3. Example: 72 sets 7 (54), then 18
         ' sets 5.
-        If ua >= 54 Then
-            ua -= 54
+        If Nummer >= 54 Then
+            Nummer -= 54
             ckb71.Checked = True
         End If
-        If ua >= 27 Then
-            ua -= 27
+        If Nummer >= 27 Then
+            Nummer -= 27
             ckb81.Checked = True
         End If
-        If ua >= 18 Then
-            ua -= 18
+        If Nummer >= 18 Then
+            Nummer -= 18
             ckb51.Checked = True
         End If
-        If ua >= 9 Then
-            ua -= 9
+        If Nummer >= 9 Then
+            Nummer -= 9
             ckb61.Checked = True
         End If
-        If ua >= 6 Then
-            ua -= 6
+        If Nummer >= 6 Then
+            Nummer -= 6
             ckb31.Checked = True
         End If
-        If ua >= 3 Then
-            ua -= 3
+        If Nummer >= 3 Then
+            Nummer -= 3
             ckb41.Checked = True
         End If
-        If ua >= 2 Then
-            ua -= 2
+        If Nummer >= 2 Then
+            Nummer -= 2
             ckb11.Checked = True
         End If
-        If ua >= 1 Then
-            ua -= 1
+        If Nummer >= 1 Then
+            Nummer -= 1
             ckb21.Checked = True
         End If
     End Sub
