@@ -22,17 +22,17 @@ Partial Class frmMDI
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.DateiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BeendenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FensterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FormularAnzeigenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.Formular3NurEinmalAnzeigenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CodierschalterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LokAdresseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MagnetartikelAdresseToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AnsichtToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FensterHorizontalAngeordnetToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FensterVertikalAngeordnetToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.FensterÜberlappendToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AlleFensterSchließenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StatusleisteAnzeigenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HilfeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.InfoÜberToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
         Me.TSSLabel1 = New System.Windows.Forms.ToolStripStatusLabel()
@@ -42,7 +42,7 @@ Partial Class frmMDI
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DateiToolStripMenuItem, Me.FensterToolStripMenuItem, Me.AnsichtToolStripMenuItem, Me.ToolStripMenuItem2, Me.ToolStripMenuItem3})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DateiToolStripMenuItem, Me.CodierschalterToolStripMenuItem, Me.AnsichtToolStripMenuItem, Me.ToolStripMenuItem2, Me.HilfeToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(531, 24)
@@ -62,28 +62,28 @@ Partial Class frmMDI
         Me.BeendenToolStripMenuItem.Size = New System.Drawing.Size(127, 22)
         Me.BeendenToolStripMenuItem.Text = "&Beenden"
         '
-        'FensterToolStripMenuItem
+        'CodierschalterToolStripMenuItem
         '
-        Me.FensterToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FormularAnzeigenToolStripMenuItem, Me.Formular3NurEinmalAnzeigenToolStripMenuItem})
-        Me.FensterToolStripMenuItem.Name = "FensterToolStripMenuItem"
-        Me.FensterToolStripMenuItem.Size = New System.Drawing.Size(91, 20)
-        Me.FensterToolStripMenuItem.Text = "&Codierschalter "
+        Me.CodierschalterToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LokAdresseToolStripMenuItem, Me.MagnetartikelAdresseToolStripMenuItem})
+        Me.CodierschalterToolStripMenuItem.Name = "CodierschalterToolStripMenuItem"
+        Me.CodierschalterToolStripMenuItem.Size = New System.Drawing.Size(91, 20)
+        Me.CodierschalterToolStripMenuItem.Text = "&Codierschalter "
         '
-        'FormularAnzeigenToolStripMenuItem
+        'LokAdresseToolStripMenuItem
         '
-        Me.FormularAnzeigenToolStripMenuItem.Name = "FormularAnzeigenToolStripMenuItem"
-        Me.FormularAnzeigenToolStripMenuItem.Size = New System.Drawing.Size(270, 22)
-        Me.FormularAnzeigenToolStripMenuItem.Text = "Lock-Adresse (1-80)"
+        Me.LokAdresseToolStripMenuItem.Name = "LokAdresseToolStripMenuItem"
+        Me.LokAdresseToolStripMenuItem.Size = New System.Drawing.Size(270, 22)
+        Me.LokAdresseToolStripMenuItem.Text = "Lock-Adresse (1-80)"
         '
-        'Formular3NurEinmalAnzeigenToolStripMenuItem
+        'MagnetartikelAdresseToolStripMenuItem
         '
-        Me.Formular3NurEinmalAnzeigenToolStripMenuItem.Name = "Formular3NurEinmalAnzeigenToolStripMenuItem"
-        Me.Formular3NurEinmalAnzeigenToolStripMenuItem.Size = New System.Drawing.Size(270, 22)
-        Me.Formular3NurEinmalAnzeigenToolStripMenuItem.Text = "Magnetartikel-Adresse (Weiche 1-256)"
+        Me.MagnetartikelAdresseToolStripMenuItem.Name = "MagnetartikelAdresseToolStripMenuItem"
+        Me.MagnetartikelAdresseToolStripMenuItem.Size = New System.Drawing.Size(270, 22)
+        Me.MagnetartikelAdresseToolStripMenuItem.Text = "Magnetartikel-Adresse (Weiche 1-256)"
         '
         'AnsichtToolStripMenuItem
         '
-        Me.AnsichtToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FensterHorizontalAngeordnetToolStripMenuItem, Me.FensterVertikalAngeordnetToolStripMenuItem, Me.FensterÜberlappendToolStripMenuItem, Me.ToolStripMenuItem1, Me.StatusleisteAnzeigenToolStripMenuItem})
+        Me.AnsichtToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FensterHorizontalAngeordnetToolStripMenuItem, Me.FensterVertikalAngeordnetToolStripMenuItem, Me.FensterÜberlappendToolStripMenuItem, Me.AlleFensterSchließenToolStripMenuItem, Me.StatusleisteAnzeigenToolStripMenuItem})
         Me.AnsichtToolStripMenuItem.Name = "AnsichtToolStripMenuItem"
         Me.AnsichtToolStripMenuItem.Size = New System.Drawing.Size(54, 20)
         Me.AnsichtToolStripMenuItem.Text = "&Ansicht"
@@ -106,11 +106,11 @@ Partial Class frmMDI
         Me.FensterÜberlappendToolStripMenuItem.Size = New System.Drawing.Size(231, 22)
         Me.FensterÜberlappendToolStripMenuItem.Text = "Fenster überlappend"
         '
-        'ToolStripMenuItem1
+        'AlleFensterSchließenToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(231, 22)
-        Me.ToolStripMenuItem1.Text = "&Alle Fenster schließen"
+        Me.AlleFensterSchließenToolStripMenuItem.Name = "AlleFensterSchließenToolStripMenuItem"
+        Me.AlleFensterSchließenToolStripMenuItem.Size = New System.Drawing.Size(231, 22)
+        Me.AlleFensterSchließenToolStripMenuItem.Text = "&Alle Fenster schließen"
         '
         'StatusleisteAnzeigenToolStripMenuItem
         '
@@ -126,12 +126,12 @@ Partial Class frmMDI
         Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
         Me.ToolStripMenuItem2.Size = New System.Drawing.Size(12, 20)
         '
-        'ToolStripMenuItem3
+        'HilfeToolStripMenuItem
         '
-        Me.ToolStripMenuItem3.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InfoÜberToolStripMenuItem})
-        Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
-        Me.ToolStripMenuItem3.Size = New System.Drawing.Size(24, 20)
-        Me.ToolStripMenuItem3.Text = "?"
+        Me.HilfeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InfoÜberToolStripMenuItem})
+        Me.HilfeToolStripMenuItem.Name = "HilfeToolStripMenuItem"
+        Me.HilfeToolStripMenuItem.Size = New System.Drawing.Size(24, 20)
+        Me.HilfeToolStripMenuItem.Text = "?"
         '
         'InfoÜberToolStripMenuItem
         '
@@ -174,20 +174,20 @@ Partial Class frmMDI
     End Sub
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents DateiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FensterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents FormularAnzeigenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CodierschalterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LokAdresseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BeendenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AnsichtToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FensterHorizontalAngeordnetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FensterVertikalAngeordnetToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FensterÜberlappendToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Formular3NurEinmalAnzeigenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MagnetartikelAdresseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents TSSLabel1 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents StatusleisteAnzeigenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlleFensterSchließenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HilfeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InfoÜberToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
 End Class

@@ -23,7 +23,7 @@ Public Class frmMDI
         Me.LayoutMdi(System.Windows.Forms.MdiLayout.Cascade)
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub AlleFensterSchließenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AlleFensterSchließenToolStripMenuItem.Click
         'alle Fenster schließen
         ' MdiChildren hands back an array built before the loop, so closing children inside it
         ' does not upset the iteration.
@@ -46,7 +46,7 @@ Public Class frmMDI
     End Sub
 
     'Formular mit Codierschalter 1 anzeigen
-    Private Sub FormularAnzeigenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FormularAnzeigenToolStripMenuItem.Click
+    Private Sub LokAdresseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LokAdresseToolStripMenuItem.Click
         ' An instance is built only to read its Name; the open check goes by that name, so each
         ' window type is shown at most once.
         Dim frmX As New frmAdresseLok
@@ -69,7 +69,7 @@ Public Class frmMDI
 
     End Sub
 
-    Private Sub Formular3NurEinmalAnzeigenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Formular3NurEinmalAnzeigenToolStripMenuItem.Click
+    Private Sub MagnetartikelAdresseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MagnetartikelAdresseToolStripMenuItem.Click
         ' Same one-instance rule as the locomotive window.
         Dim frmX As New frmAdresseWeiche
 

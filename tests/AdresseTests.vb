@@ -37,7 +37,7 @@ Public Class AdresseTests
 
     <Fact>
     Public Sub Lok_Schalter_ergeben_Adresse()
-        Dim lok = Oeffne(Of frmAdresseLok)(mdi.FormularAnzeigenToolStripMenuItem)
+        Dim lok = Oeffne(Of frmAdresseLok)(mdi.LokAdresseToolStripMenuItem)
         Dim schalter = {Nothing, lok.ckb1, lok.ckb2, lok.ckb3, lok.ckb4, lok.ckb5, lok.ckb6, lok.ckb7, lok.ckb8}
         Dim leds = {lok.pbxLED2, lok.pbxLED1}
 
@@ -56,7 +56,7 @@ Public Class AdresseTests
 
     <Fact>
     Public Sub Lok_Adresse_ergibt_Schalter()
-        Dim lok = Oeffne(Of frmAdresseLok)(mdi.FormularAnzeigenToolStripMenuItem)
+        Dim lok = Oeffne(Of frmAdresseLok)(mdi.LokAdresseToolStripMenuItem)
         Dim unten = {lok.ckb11, lok.ckb21, lok.ckb31, lok.ckb41, lok.ckb51, lok.ckb61, lok.ckb71, lok.ckb81}
 
         lok.nudLokadresse.Value = 5
@@ -69,7 +69,7 @@ Public Class AdresseTests
 
     <Fact>
     Public Sub Weiche_Schalter_ergeben_Adresse()
-        Dim weiche = Oeffne(Of frmAdresseWeiche)(mdi.Formular3NurEinmalAnzeigenToolStripMenuItem)
+        Dim weiche = Oeffne(Of frmAdresseWeiche)(mdi.MagnetartikelAdresseToolStripMenuItem)
         Dim schalter = {Nothing, weiche.ckb1, weiche.ckb2, weiche.ckb3, weiche.ckb4, weiche.ckb5,
                         weiche.ckb6, weiche.ckb7, weiche.ckb8, weiche.ckb9, weiche.ckb10}
         Dim leds = {weiche.pbxLED3, weiche.pbxLED2, weiche.pbxLED1}
@@ -91,7 +91,7 @@ Public Class AdresseTests
 
     <Fact>
     Public Sub Weiche_Adresse_ergibt_Schalter()
-        Dim weiche = Oeffne(Of frmAdresseWeiche)(mdi.Formular3NurEinmalAnzeigenToolStripMenuItem)
+        Dim weiche = Oeffne(Of frmAdresseWeiche)(mdi.MagnetartikelAdresseToolStripMenuItem)
         Dim unten = {weiche.ckb11, weiche.ckb21, weiche.ckb31, weiche.ckb41, weiche.ckb51,
                      weiche.ckb61, weiche.ckb71, weiche.ckb81, weiche.ckb91, weiche.ckb101}
 

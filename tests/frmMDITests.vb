@@ -52,8 +52,8 @@ Public Class frmMDITests
 
     <Fact>
     Public Sub Ansicht_ordnet_die_Fenster_an()
-        Dim lok = Oeffne(Of frmAdresseLok)(mdi.FormularAnzeigenToolStripMenuItem)
-        Dim weiche = Oeffne(Of frmAdresseWeiche)(mdi.Formular3NurEinmalAnzeigenToolStripMenuItem)
+        Dim lok = Oeffne(Of frmAdresseLok)(mdi.LokAdresseToolStripMenuItem)
+        Dim weiche = Oeffne(Of frmAdresseWeiche)(mdi.MagnetartikelAdresseToolStripMenuItem)
 
         mdi.FensterHorizontalAngeordnetToolStripMenuItem.PerformClick()
         Assert.Equal(lok.Left, weiche.Left)
@@ -88,12 +88,12 @@ Public Class frmMDITests
 
     <Fact>
     Public Sub Lokadresse_wird_nur_einmal_gezeigt()
-        NurEinmal(Of frmAdresseLok)(mdi.FormularAnzeigenToolStripMenuItem)
+        NurEinmal(Of frmAdresseLok)(mdi.LokAdresseToolStripMenuItem)
     End Sub
 
     <Fact>
     Public Sub Magnetartikeladresse_wird_nur_einmal_gezeigt()
-        NurEinmal(Of frmAdresseWeiche)(mdi.Formular3NurEinmalAnzeigenToolStripMenuItem)
+        NurEinmal(Of frmAdresseWeiche)(mdi.MagnetartikelAdresseToolStripMenuItem)
     End Sub
 
     <Fact>
@@ -104,12 +104,12 @@ Public Class frmMDITests
 
     <Fact>
     Public Sub Alle_Fenster_schliessen_und_wieder_oeffnen()
-        mdi.FormularAnzeigenToolStripMenuItem.PerformClick()
-        mdi.Formular3NurEinmalAnzeigenToolStripMenuItem.PerformClick()
-        mdi.ToolStripMenuItem1.PerformClick()
+        mdi.LokAdresseToolStripMenuItem.PerformClick()
+        mdi.MagnetartikelAdresseToolStripMenuItem.PerformClick()
+        mdi.AlleFensterSchließenToolStripMenuItem.PerformClick()
         Assert.Empty(mdi.MdiChildren)
-        mdi.FormularAnzeigenToolStripMenuItem.PerformClick()
-        mdi.Formular3NurEinmalAnzeigenToolStripMenuItem.PerformClick()
+        mdi.LokAdresseToolStripMenuItem.PerformClick()
+        mdi.MagnetartikelAdresseToolStripMenuItem.PerformClick()
         Assert.Equal(2, mdi.MdiChildren.Length)
     End Sub
 
